@@ -16,6 +16,7 @@ Public Class ReportingService2005SoapClient
     Inherits System.ServiceModel.ClientBase(Of ReportingService2005Soap)
     Implements ReportingService2005Soap
     
+#If NETFRAMEWORK Then
     ''' <summary>
     ''' Uses the one client endpoint in configuration whose contract is this interface. WCF
     ''' throws InvalidOperationException while constructing the client when configuration holds
@@ -51,6 +52,7 @@ Public Class ReportingService2005SoapClient
     Public Sub New(ByVal endpointConfigurationName As String, ByVal remoteAddress As System.ServiceModel.EndpointAddress)
         MyBase.New(endpointConfigurationName, remoteAddress)
     End Sub
+#End If
     
     ''' <summary>
     ''' Needs no configuration file: binding and address are both supplied in code. Message size

@@ -13,6 +13,7 @@ Public Class ReportingService2005SoapClient
     Inherits System.ServiceModel.ClientBase(Of WindowsApplication2.rs.ReportingService2005Soap)
     Implements WindowsApplication2.rs.ReportingService2005Soap
 
+#If NETFRAMEWORK Then
     ''' <summary>
     ''' Takes the client endpoint for this contract from the application configuration;
     ''' ClientBase throws if the configuration holds none for it, or more than one.
@@ -44,6 +45,7 @@ Public Class ReportingService2005SoapClient
     Public Sub New(ByVal endpointConfigurationName As String, ByVal remoteAddress As System.ServiceModel.EndpointAddress)
         MyBase.New(endpointConfigurationName, remoteAddress)
     End Sub
+#End If
 
     ''' <summary>
     ''' Nothing is read from configuration. The caller supplies every binding setting, including
