@@ -135,7 +135,7 @@ Public Class SchedulingTests
     Public Sub SubscriptionsAreKeptListedAndRunByEvents(ByVal part As Integer)
         Dim c = Report(Report(Client(part), "A"), "B")
         c.CreateDataSource(Nothing, "DS", "/", False, New DataSourceDefinition With {.Extension = "SQL"}, Nothing)
-        Dim plain, driven, other As String
+        Dim plain As String = Nothing, driven As String = Nothing, other As String = Nothing
         c.CreateSubscription(Nothing, "/A", Email("ann@here"), "Plain", "TimedSubscription", "m1", {New ParameterValue With {.Name = "Year", .Value = "2025"}}, plain)
         c.LogonUser("bob", "pw", Nothing)
         c.CreateDataDrivenSubscription(Nothing, "/A", Email("bob@here"), New DataRetrievalPlan With {.Item = New DataSourceReference With {.Reference = "/DS"},
@@ -143,7 +143,7 @@ Public Class SchedulingTests
         c.Logoff()
         c.CreateSubscription(Nothing, "/B", Email("cy@here"), "Other", "SnapshotUpdated", Nothing, Nothing, other)
 
-        Dim owner, description, status, eventType, matchData As String
+        Dim owner As String = Nothing, description As String = Nothing, status As String = Nothing, eventType As String = Nothing, matchData As String = Nothing
         Dim settings As ExtensionSettings = Nothing
         Dim active As ActiveState = Nothing
         Dim values As ParameterValue() = Nothing
