@@ -181,7 +181,8 @@ Public Class CatalogTests
     <Theory, MemberData(NameOf(Parts))>
     Public Sub SystemPropertiesAreSetAndRead(ByVal part As Integer)
         Dim c = Client(part)
-        c.SetSystemProperties({New [Property] With {.Name = "SiteName", .Value = "Reports"}})
+        Dim header As ServerInfoHeader = c.SetSystemProperties({New [Property] With {.Name = "SiteName", .Value = "Reports"}})
+        Assert.Equal("Stand-in", header.ReportServerEdition)
         Dim values As [Property]() = Nothing
         c.GetSystemProperties({New [Property] With {.Name = "SiteName"}}, values)
         Assert.Equal("Reports", values.Single().Value)

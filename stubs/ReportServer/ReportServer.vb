@@ -13,7 +13,7 @@ Partial Public Class ReportServer
         Public Content As Byte()
         Public Own As New List(Of [Property])
         Public Definition As DataSourceDefinition
-        Public Link As String
+        Public Link As String ' the report a linked report shows, or the data source a model was generated from
         Public Parameters As ReportParameter()
         Public DataSources As New List(Of DataSource)
         Public Execution As ExecutionSettingEnum
