@@ -11,10 +11,15 @@ Partial Public Class ReportServer
         Return New GetReportDefinitionResponse With {.Definition = Find(r.Report, ItemTypeEnum.Report).Content}
     End Function
 
+    ' Replaces the definition of a report or model with well-formed XML.
+    Private Sub Define(ByVal path As String, ByVal type As ItemTypeEnum, ByVal definition As Byte())
+        Dim entry = Find(path, type)
+        Xml(definition)
+        Touch(entry, definition)
+    End Sub
+
     Public Function SetReportDefinition(ByVal r As SetReportDefinitionRequest) As SetReportDefinitionResponse
-        Dim entry = Find(r.Report, ItemTypeEnum.Report)
-        Xml(r.Definition)
-        Touch(entry, r.Definition)
+        Define(r.Report, ItemTypeEnum.Report, r.Definition)
         Return New SetReportDefinitionResponse()
     End Function
 

@@ -156,9 +156,7 @@ Partial Public Class ReportServer
     End Function
 
     Public Function SetModelDefinition(ByVal r As SetModelDefinitionRequest) As SetModelDefinitionResponse
-        Dim entry = Find(r.Model, ItemTypeEnum.Model)
-        Xml(r.Definition)
-        Touch(entry, r.Definition)
+        Define(r.Model, ItemTypeEnum.Model, r.Definition)
         Return New SetModelDefinitionResponse()
     End Function
 
